@@ -12,17 +12,16 @@ Public Class frmGradients
         g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
 
         Dim Font As Font = New Font("Comic Sans MS", 48, FontStyle.Bold, GraphicsUnit.Point)
-        Dim start As New PointF(0.0F, 0.0F)
+        Dim start As New PointF(20.0F, 20.0F)
         Dim text As String = "Gradient Text"
         Dim size As New SizeF
         size = g.MeasureString(text, Font)
         Dim [end] As New PointF
-        [end].X = size.Width
-        [end].Y = size.Height
+        [end].X = start.X + size.Width
+        [end].Y = start.Y + size.Height
 
 
-        ' The blend runs from the origin to the measured text size, not from the drawing point
-        ' (20,20). Outside that span the brush repeats its colours.
+        ' The blend runs from the drawing point (20,20) to that point plus the measured text size.
         Dim b As New LinearGradientBrush(start, _
           [end], Color.Yellow, Color.Blue)
         g.DrawString(text, Font, b, 20, 20)
@@ -79,12 +78,13 @@ Public Class frmGradients
         ' Set the center point of the path
         For i As Double = 0 To 100
             ' The centre first moves down at x 200 (y 0 to 100), then across at y 50 (x 0 to 400).
-            ' Each step refills the whole rectangle with no delay, so the speed depends on the
-            ' machine.
+            ' Each step refills the whole rectangle and pauses 5 ms, so the run takes a few seconds
+            ' on any machine.
             b.CenterPoint = New PointF(200, i)
 
             ' Draw the gradient brush filling in the path
             g.FillPath(b, path)
+            Threading.Thread.Sleep(5)
 
         Next
 
@@ -94,6 +94,7 @@ Public Class frmGradients
 
             ' Draw the gradient brush filling in the path
             g.FillPath(b, path)
+            Threading.Thread.Sleep(5)
 
         Next
 
