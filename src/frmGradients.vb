@@ -25,6 +25,9 @@ Public Class frmGradients
         Dim b As New LinearGradientBrush(start, _
           [end], Color.Yellow, Color.Blue)
         g.DrawString(text, Font, b, 20, 20)
+        b.Dispose()
+        Font.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -54,6 +57,9 @@ Public Class frmGradients
 
         ' Draw the path filled in with the path gradient.
         g.FillPath(b, path)
+        b.Dispose()
+        path.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -97,6 +103,9 @@ Public Class frmGradients
             Threading.Thread.Sleep(5)
 
         Next
+        b.Dispose()
+        path.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -120,6 +129,9 @@ Public Class frmGradients
 
         ' Draw the path filled in with the path gradient.
         g.FillPath(b, path)
+        b.Dispose()
+        path.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -138,6 +150,9 @@ Public Class frmGradients
              Color.Purple, LinearGradientMode.ForwardDiagonal)
 
         g.FillPath(b, path)
+        b.Dispose()
+        path.Dispose()
+        g.Dispose()
 
     End Sub
 
@@ -157,6 +172,8 @@ Public Class frmGradients
         ' Fill a second rectangle with the same brush. Note how the
         ' gradient is continuous across both rectangles.
         g.FillRectangle(b, New Rectangle(20, 150, 600, 100))
+        b.Dispose()
+        g.Dispose()
 
     End Sub
 End Class
