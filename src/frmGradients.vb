@@ -135,7 +135,7 @@ Public Class frmGradients
 
     End Sub
 
-    Private Sub bttnLinearGradient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnDiagGradient.Click
+    Private Sub bttnDiagGradient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnDiagGradient.Click
         Dim g As Graphics = CreateGraphics()
         g.Clear(BackColor)
 
@@ -156,7 +156,7 @@ Public Class frmGradients
 
     End Sub
 
-    Private Sub LinearGradient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnLinearGradient.Click
+    Private Sub bttnLinearGradient_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bttnLinearGradient.Click
         Dim g As Graphics = CreateGraphics()
         g.Clear(BackColor)
 
