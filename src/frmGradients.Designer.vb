@@ -101,7 +101,7 @@ Partial Class frmGradients
         Me.Controls.Add(Me.bttnRectangleGradient)
         Me.Controls.Add(Me.bttnDiagGradient)
         Me.Controls.Add(Me.bttnGradientText)
-        Me.Name = "Form1"
+        Me.Name = "frmGradients"
         Me.Text = "GDI Gradients"
         Me.ResumeLayout(False)
 
