@@ -11,11 +11,11 @@ Public Class frmGradients
         'Use antialiasing when rendering text
         g.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
 
-        Dim Font As Font = New Font("Comic Sans MS", 48, FontStyle.Bold, GraphicsUnit.Point)
+        Dim textFont As Font = New Font("Comic Sans MS", 48, FontStyle.Bold, GraphicsUnit.Point)
         Dim start As New PointF(20.0F, 20.0F)
         Dim text As String = "Gradient Text"
         Dim size As New SizeF
-        size = g.MeasureString(text, Font)
+        size = g.MeasureString(text, textFont)
         Dim [end] As New PointF
         [end].X = start.X + size.Width
         [end].Y = start.Y + size.Height
@@ -24,9 +24,9 @@ Public Class frmGradients
         ' The blend runs from the drawing point (20,20) to that point plus the measured text size.
         Dim b As New LinearGradientBrush(start, _
           [end], Color.Yellow, Color.Blue)
-        g.DrawString(text, Font, b, 20, 20)
+        g.DrawString(text, textFont, b, 20, 20)
         b.Dispose()
-        Font.Dispose()
+        textFont.Dispose()
         g.Dispose()
 
     End Sub
