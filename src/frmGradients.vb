@@ -14,8 +14,7 @@ Public Class frmGradients
         Dim textFont As Font = New Font("Comic Sans MS", 48, FontStyle.Bold, GraphicsUnit.Point)
         Dim start As New PointF(20.0F, 20.0F)
         Dim text As String = "Gradient Text"
-        Dim size As New SizeF
-        size = g.MeasureString(text, textFont)
+        Dim size As SizeF = g.MeasureString(text, textFont)
         Dim [end] As New PointF
         [end].X = start.X + size.Width
         [end].Y = start.Y + size.Height
@@ -24,7 +23,7 @@ Public Class frmGradients
         ' The blend runs from the drawing point (20,20) to that point plus the measured text size.
         Dim b As New LinearGradientBrush(start, _
           [end], Color.Yellow, Color.Blue)
-        g.DrawString(text, textFont, b, 20, 20)
+        g.DrawString(text, textFont, b, start)
         b.Dispose()
         textFont.Dispose()
         g.Dispose()
