@@ -71,7 +71,6 @@ Public Class frmGradients
         Dim surroundColors() As Color = {Color.Black, Color.Black, _
         Color.Black, Color.Black}
         Dim centerColor As Color = Color.Silver
-        Dim count As Integer = 1
 
         ' Set the color of the path. Set the color at the
         ' center of the path to silver.
